@@ -16,6 +16,8 @@ Public Class InvFrm
         ' Only an empty name is refused; a name made only of spaces is still added.
         If txt.Length < 1 Then
             MessageBox.Show("Please Enter A Name")
+        ElseIf TreeView1.SelectedNode Is Nothing Then
+            MessageBox.Show("Select an Item")
         Else
             Dim nod As New TreeNode(txt)
             ' The video goes under whichever node is selected.
@@ -35,6 +37,6 @@ Public Class InvFrm
     End Sub
 
     Private Sub txtNam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNam.TextChanged
-        TreeView1.SelectedNode.ImageIndex = 3
+        If TreeView1.SelectedNode IsNot Nothing Then TreeView1.SelectedNode.ImageIndex = 3
     End Sub
 End Class

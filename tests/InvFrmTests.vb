@@ -47,6 +47,9 @@ Public Class InvFrmTests
     Public Sub AddVideoPutsItUnderTheSelectedCategory()
         Dim comedy As TreeNode = frm.TreeView1.Nodes(1)
         Dim horror As TreeNode = frm.TreeView1.Nodes(3)
+        frm.TreeView1.SelectedNode = Nothing
+        frm.txtNam.Text = "Jaws"
+        Assert.Equal("Select an Item", ClickThroughMessage(frm.butAdd))
         frm.TreeView1.SelectedNode = comedy
         frm.txtNam.Text = "Airplane"
         Assert.Equal(3, comedy.ImageIndex)
