@@ -19,7 +19,7 @@ Partial Class CusFrm
     '請不要使用程式碼編輯器進行修改。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.tabPage = New System.Windows.Forms.TabControl()
+        Me.tabInfo = New System.Windows.Forms.TabControl()
         Me.tabOne = New System.Windows.Forms.TabPage()
         Me.tabTwo = New System.Windows.Forms.TabPage()
         Me.txtLasNam = New System.Windows.Forms.TextBox()
@@ -34,20 +34,20 @@ Partial Class CusFrm
         Me.lblCreCom = New System.Windows.Forms.Label()
         Me.txtAccNum = New System.Windows.Forms.TextBox()
         Me.txtCreCar = New System.Windows.Forms.TextBox()
-        Me.tabPage.SuspendLayout()
+        Me.tabInfo.SuspendLayout()
         Me.tabOne.SuspendLayout()
         Me.tabTwo.SuspendLayout()
         Me.SuspendLayout()
         '
-        'tabPage
+        'tabInfo
         '
-        Me.tabPage.Controls.Add(Me.tabOne)
-        Me.tabPage.Controls.Add(Me.tabTwo)
-        Me.tabPage.Location = New System.Drawing.Point(12, 12)
-        Me.tabPage.Name = "tabPage"
-        Me.tabPage.SelectedIndex = 0
-        Me.tabPage.Size = New System.Drawing.Size(233, 140)
-        Me.tabPage.TabIndex = 0
+        Me.tabInfo.Controls.Add(Me.tabOne)
+        Me.tabInfo.Controls.Add(Me.tabTwo)
+        Me.tabInfo.Location = New System.Drawing.Point(12, 12)
+        Me.tabInfo.Name = "tabInfo"
+        Me.tabInfo.SelectedIndex = 0
+        Me.tabInfo.Size = New System.Drawing.Size(233, 140)
+        Me.tabInfo.TabIndex = 0
         '
         'tabOne
         '
@@ -182,10 +182,10 @@ Partial Class CusFrm
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(292, 161)
-        Me.Controls.Add(Me.tabPage)
+        Me.Controls.Add(Me.tabInfo)
         Me.Name = "CusFrm"
         Me.Text = "Customer Form"
-        Me.tabPage.ResumeLayout(False)
+        Me.tabInfo.ResumeLayout(False)
         Me.tabOne.ResumeLayout(False)
         Me.tabOne.PerformLayout()
         Me.tabTwo.ResumeLayout(False)
@@ -193,7 +193,7 @@ Partial Class CusFrm
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents tabPage As System.Windows.Forms.TabControl
+    Friend WithEvents tabInfo As System.Windows.Forms.TabControl
     Friend WithEvents tabOne As System.Windows.Forms.TabPage
     Friend WithEvents tabTwo As System.Windows.Forms.TabPage
     Friend WithEvents txtCusNum As System.Windows.Forms.TextBox

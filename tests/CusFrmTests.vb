@@ -4,12 +4,12 @@ Public Class CusFrmTests
     Public Sub EnteringACustomerKeepsEachBoxOnItsTab()
         Using frm As New TELNOTRO.CusFrm()
             frm.Show()
-            Assert.Equal({"Personal Information", "Financial Information"}, frm.tabPage.TabPages.Cast(Of TabPage)().Select(Function(t) t.Text))
+            Assert.Equal({"Personal Information", "Financial Information"}, frm.tabInfo.TabPages.Cast(Of TabPage)().Select(Function(t) t.Text))
             Dim boxes As New Dictionary(Of TabPage, TextBox()) From {
                 {frm.tabOne, {frm.txtLasNam, frm.txtFirNam, frm.txtPhoNum, frm.txtCusNum}},
                 {frm.tabTwo, {frm.txtCreCar, frm.txtAccNum}}}
             For Each page As TabPage In boxes.Keys
-                frm.tabPage.SelectedTab = page
+                frm.tabInfo.SelectedTab = page
                 For Each pair As KeyValuePair(Of TabPage, TextBox()) In boxes
                     Assert.All(pair.Value, Sub(box) Assert.Equal(pair.Key Is page, box.Visible))
                 Next
@@ -18,7 +18,7 @@ Public Class CusFrmTests
                 Next
             Next
 
-            frm.tabPage.SelectedTab = frm.tabOne
+            frm.tabInfo.SelectedTab = frm.tabOne
             Assert.All(boxes.Values.SelectMany(Function(b) b), Sub(box) Assert.Equal(box.Name, box.Text))
         End Using
     End Sub
