@@ -19,9 +19,8 @@ Public Class InvFrm
         ElseIf TreeView1.SelectedNode Is Nothing Then
             MessageBox.Show("Select an Item")
         Else
-            Dim nod As New TreeNode(txt)
             ' The video goes under whichever node is selected.
-            TreeView1.SelectedNode.Nodes.Add(nod)
+            TreeView1.SelectedNode.Nodes.Add(New TreeNode(txt))
         End If
 
     End Sub
